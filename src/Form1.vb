@@ -75,8 +75,8 @@ Public Class Form1
         Dim speed = ""
         Dim rcon = ""
         Dim scoreboard = ""
-        Dim kik = ""
-        Dim spectate = ""
+        Dim inactiveSpectate = ""
+        Dim inactiveKick = ""
         Dim gizmo1 = ""
         Dim gizmo2 = ""
         Dim gizmo3 = ""
@@ -99,12 +99,10 @@ Public Class Form1
         ' Form2 here is the default instance, so reading it creates the window if Inactivity
         ' Settings was never opened. Its empty boxes then write nothing.
         If Form2.TextBox1.Text <> "" Then
-            ' kik takes Form2.TextBox1 and is written as g_inactivespectate. spectate takes
-            ' Form2.TextBox2 and is written as g_inactivekick.
-            kik = Form2.TextBox1.Text
+            inactiveSpectate = Form2.TextBox1.Text
         End If
         If Form2.TextBox2.Text <> "" Then
-            spectate = Form2.TextBox2.Text
+            inactiveKick = Form2.TextBox2.Text
         End If
         If giz1 <> "" Then
             gizmo1 = giz1
@@ -122,13 +120,13 @@ Public Class Form1
         ' Cancelling the dialog writes nothing, and the values gathered above are dropped.
         If save.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             Dim saved = save.FileName
-            ' Late binding to the COM FileSystemObject: every call on textfile and objwrite is
+            ' Late binding to the COM FileSystemObject: every call on fileSystem and objwrite is
             ' resolved at run time, so a misspelled method fails only when a save runs.
-            Dim textfile As Object = CreateObject("Scripting.FileSystemObject")
+            Dim fileSystem As Object = CreateObject("Scripting.FileSystemObject")
             ' FileSystemObject mode 2 opens for writing and replaces any existing content, and
             ' True creates the file if it does not exist. Appending "" makes the file name a
             ' string for the late-bound call.
-            Dim objwrite = textfile.OpenTextFile(saved & "", 2, True)
+            Dim objwrite = fileSystem.OpenTextFile(saved & "", 2, True)
 
 
             objwrite.WriteLine("//This config was created with MoHConfig. Thankyou for using MoHConfig")
@@ -180,15 +178,15 @@ Public Class Form1
                 objwrite.writeline(gizmo3)
                 objwrite.writeline("")
             End If
-            If kik <> "" Then
+            If inactiveSpectate <> "" Then
                 objwrite.writeline("//Sets the Inactivity Spectator Time")
-                objwrite.writeline("seta g_inactivespectate " & kik)
+                objwrite.writeline("seta g_inactivespectate " & inactiveSpectate)
                 objwrite.writeline("")
             End If
 
-            If spectate <> "" Then
+            If inactiveKick <> "" Then
                 objwrite.writeline("//Sets the Inactivity Kick")
-                objwrite.writeline("seta g_inactivekick " & spectate)
+                objwrite.writeline("seta g_inactivekick " & inactiveKick)
                 objwrite.writeline("")
             End If
             objwrite.writeline("")
@@ -203,7 +201,7 @@ Public Class Form1
             objwrite.Close()
             ' Dropping the references lets the COM objects be released.
             objwrite = Nothing
-            textfile = Nothing
+            fileSystem = Nothing
         End If
 
     End Sub
@@ -287,8 +285,8 @@ Public Class Form1
         Dim speed = ""
         Dim rcon = ""
         Dim scoreboard = ""
-        Dim kik = ""
-        Dim spectate = ""
+        Dim inactiveSpectate = ""
+        Dim inactiveKick = ""
         Dim gizmo1 = ""
         Dim gizmo2 = ""
         Dim gizmo3 = ""
@@ -305,10 +303,10 @@ Public Class Form1
             scoreboard = TextBox9.Text
         End If
         If Form2.TextBox1.Text <> "" Then
-            kik = Form2.TextBox1.Text
+            inactiveSpectate = Form2.TextBox1.Text
         End If
         If Form2.TextBox2.Text <> "" Then
-            spectate = Form2.TextBox2.Text
+            inactiveKick = Form2.TextBox2.Text
         End If
         If giz1 <> "" Then
             gizmo1 = giz1
@@ -325,8 +323,8 @@ Public Class Form1
 
         If save.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             Dim saved = save.FileName
-            Dim textfile As Object = CreateObject("Scripting.FileSystemObject")
-            Dim objwrite = textfile.OpenTextFile(saved & "", 2, True)
+            Dim fileSystem As Object = CreateObject("Scripting.FileSystemObject")
+            Dim objwrite = fileSystem.OpenTextFile(saved & "", 2, True)
 
 
             objwrite.WriteLine("//This config was created with MoHConfig. Thankyou for using MoHConfig")
@@ -370,15 +368,15 @@ Public Class Form1
                 objwrite.writeline(gizmo3)
                 objwrite.writeline("")
             End If
-            If kik <> "" Then
+            If inactiveSpectate <> "" Then
                 objwrite.writeline("//Sets the Inactivity Spectator Time")
-                objwrite.writeline("seta g_inactivespectate " & kik)
+                objwrite.writeline("seta g_inactivespectate " & inactiveSpectate)
                 objwrite.writeline("")
             End If
 
-            If spectate <> "" Then
+            If inactiveKick <> "" Then
                 objwrite.writeline("//Sets the Inactivity Kick")
-                objwrite.writeline("seta g_inactivekick " & spectate)
+                objwrite.writeline("seta g_inactivekick " & inactiveKick)
                 objwrite.writeline("")
             End If
             objwrite.writeline("")
@@ -391,7 +389,7 @@ Public Class Form1
             objwrite.writeline("//Thankyou for using MoHConfig")
             objwrite.Close()
             objwrite = Nothing
-            textfile = Nothing
+            fileSystem = Nothing
         End If
     End Sub
 
@@ -400,8 +398,8 @@ Public Class Form1
         Dim speed = ""
         Dim rcon = ""
         Dim scoreboard = ""
-        Dim kik = ""
-        Dim spectate = ""
+        Dim inactiveSpectate = ""
+        Dim inactiveKick = ""
         Dim gizmo1 = ""
         Dim gizmo2 = ""
         Dim gizmo3 = ""
@@ -418,10 +416,10 @@ Public Class Form1
             scoreboard = TextBox9.Text
         End If
         If Form2.TextBox1.Text <> "" Then
-            kik = Form2.TextBox1.Text
+            inactiveSpectate = Form2.TextBox1.Text
         End If
         If Form2.TextBox2.Text <> "" Then
-            spectate = Form2.TextBox2.Text
+            inactiveKick = Form2.TextBox2.Text
         End If
         If giz1 <> "" Then
             gizmo1 = giz1
@@ -440,8 +438,8 @@ Public Class Form1
 
         If save.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             Dim saved = save.FileName
-            Dim textfile As Object = CreateObject("Scripting.FileSystemObject")
-            Dim objwrite = textfile.OpenTextFile(saved & "", 2, True)
+            Dim fileSystem As Object = CreateObject("Scripting.FileSystemObject")
+            Dim objwrite = fileSystem.OpenTextFile(saved & "", 2, True)
 
 
             objwrite.WriteLine("//This config was created with MoHConfig. Thankyou for using MoHConfig")
@@ -485,15 +483,15 @@ Public Class Form1
                 objwrite.writeline(gizmo3)
                 objwrite.writeline("")
             End If
-            If kik <> "" Then
+            If inactiveSpectate <> "" Then
                 objwrite.writeline("//Sets the Inactivity Spectator Time")
-                objwrite.writeline("seta g_inactivespectate " & kik)
+                objwrite.writeline("seta g_inactivespectate " & inactiveSpectate)
                 objwrite.writeline("")
             End If
 
-            If spectate <> "" Then
+            If inactiveKick <> "" Then
                 objwrite.writeline("//Sets the Inactivity Kick")
-                objwrite.writeline("seta g_inactivekick " & spectate)
+                objwrite.writeline("seta g_inactivekick " & inactiveKick)
                 objwrite.writeline("")
             End If
             objwrite.writeline("")
@@ -506,7 +504,7 @@ Public Class Form1
             objwrite.writeline("//Thankyou for using MoHConfig")
             objwrite.Close()
             objwrite = Nothing
-            textfile = Nothing
+            fileSystem = Nothing
         End If
     End Sub
 
@@ -544,8 +542,8 @@ Public Class Form1
         Dim speed = ""
         Dim rcon = ""
         Dim scoreboard = ""
-        Dim kik = ""
-        Dim spectate = ""
+        Dim inactiveSpectate = ""
+        Dim inactiveKick = ""
         Dim gizmo1 = ""
         Dim gizmo2 = ""
         Dim gizmo3 = ""
@@ -562,10 +560,10 @@ Public Class Form1
             scoreboard = TextBox9.Text
         End If
         If Form2.TextBox1.Text <> "" Then
-            kik = Form2.TextBox1.Text
+            inactiveSpectate = Form2.TextBox1.Text
         End If
         If Form2.TextBox2.Text <> "" Then
-            spectate = Form2.TextBox2.Text
+            inactiveKick = Form2.TextBox2.Text
         End If
         If giz1 <> "" Then
             gizmo1 = giz1
@@ -584,8 +582,8 @@ Public Class Form1
 
         If save.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             Dim saved = save.FileName
-            Dim textfile As Object = CreateObject("Scripting.FileSystemObject")
-            Dim objwrite = textfile.OpenTextFile(saved & "", 2, True)
+            Dim fileSystem As Object = CreateObject("Scripting.FileSystemObject")
+            Dim objwrite = fileSystem.OpenTextFile(saved & "", 2, True)
 
 
             objwrite.WriteLine("//This config was created with MoHConfig. Thankyou for using MoHConfig")
@@ -629,15 +627,15 @@ Public Class Form1
                 objwrite.writeline(gizmo3)
                 objwrite.writeline("")
             End If
-            If kik <> "" Then
+            If inactiveSpectate <> "" Then
                 objwrite.writeline("//Sets the Inactivity Spectator Time")
-                objwrite.writeline("seta g_inactivespectate " & kik)
+                objwrite.writeline("seta g_inactivespectate " & inactiveSpectate)
                 objwrite.writeline("")
             End If
 
-            If spectate <> "" Then
+            If inactiveKick <> "" Then
                 objwrite.writeline("//Sets the Inactivity Kick")
-                objwrite.writeline("seta g_inactivekick " & spectate)
+                objwrite.writeline("seta g_inactivekick " & inactiveKick)
                 objwrite.writeline("")
             End If
             objwrite.writeline("")
@@ -650,7 +648,7 @@ Public Class Form1
             objwrite.writeline("//Thankyou for using MoHConfig")
             objwrite.Close()
             objwrite = Nothing
-            textfile = Nothing
+            fileSystem = Nothing
         End If
     End Sub
 
