@@ -75,7 +75,7 @@ Partial Class Form1
         Me.CheckToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator
         Me.ExitToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.delta = New System.Windows.Forms.Label
+        Me.emptyScoreboard = New System.Windows.Forms.Label
         Me.Button1 = New System.Windows.Forms.Button
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.ReportABugToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -481,14 +481,14 @@ Partial Class Form1
         Me.ExitToolStripMenuItem1.Size = New System.Drawing.Size(125, 22)
         Me.ExitToolStripMenuItem1.Text = "Exit"
         '
-        'delta
+        'emptyScoreboard
         '
-        Me.delta.AutoSize = True
-        Me.delta.Location = New System.Drawing.Point(340, 221)
-        Me.delta.Name = "delta"
-        Me.delta.Size = New System.Drawing.Size(122, 13)
-        Me.delta.TabIndex = 28
-        Me.delta.Text = "seta g_obj_alliedtext3 """""
+        Me.emptyScoreboard.AutoSize = True
+        Me.emptyScoreboard.Location = New System.Drawing.Point(340, 221)
+        Me.emptyScoreboard.Name = "emptyScoreboard"
+        Me.emptyScoreboard.Size = New System.Drawing.Size(122, 13)
+        Me.emptyScoreboard.TabIndex = 28
+        Me.emptyScoreboard.Text = "seta g_obj_alliedtext3 """""
         '
         'Button1
         '
@@ -516,7 +516,7 @@ Partial Class Form1
         Me.ClientSize = New System.Drawing.Size(260, 218)
         Me.ContextMenuStrip = Me.ContextMenuStrip1
         Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.delta)
+        Me.Controls.Add(Me.emptyScoreboard)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.Button4)
         Me.Controls.Add(Me.Label3)
@@ -593,7 +593,7 @@ Partial Class Form1
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents CompileToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
-    Friend WithEvents delta As System.Windows.Forms.Label
+    Friend WithEvents emptyScoreboard As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents GizmoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -3,7 +3,7 @@ Public Class Form1
     ''' Timer1_Tick copies Gizmo.TextBox1 into giz1, giz2 or giz3 when this is 1, 2 or 3. 0, the
     ''' reset value, matches none of them. Being Object, it is compared late bound.
     ''' </summary>
-    Public gizzy As Object = 0
+    Public gizmoSlot As Object = 0
     ''' <summary>
     ''' giz1 to giz3 start as Nothing. The save handlers write a Gizmo block only for one that
     ''' compares unequal to an empty string.
@@ -27,8 +27,8 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' TextBox1 is empty at load, so TextBox9 starts out equal to delta's text and an untouched
-        ' form writes no scoreboard line.
+        ' TextBox1 is empty at load, so TextBox9 starts out equal to emptyScoreboard's text and an
+        ' untouched form writes no scoreboard line.
         TextBox9.Text = TextBox7.Text + TextBox1.Text + TextBox8.Text
 
     End Sub
@@ -89,11 +89,11 @@ Public Class Form1
         If TextBox3.Text <> "" Then
             rcon = TextBox3.Text
         End If
-        ' TextBox9 equals delta's text exactly when the message box is empty. TextBox7 plus ""
-        ' plus TextBox8 gives seta g_obj_alliedtext3 "" in both. Typing Welcome gives seta
+        ' TextBox9 equals emptyScoreboard's text exactly when the message box is empty. TextBox7
+        ' plus "" plus TextBox8 gives seta g_obj_alliedtext3 "" in both. Typing Welcome gives seta
         ' g_obj_alliedtext3 "Welcome", which differs and is kept. If TextBox7 or TextBox8 is
         ' edited, the match no longer holds, and an empty message is then written.
-        If TextBox9.Text <> delta.Text Then
+        If TextBox9.Text <> emptyScoreboard.Text Then
             scoreboard = TextBox9.Text
         End If
         ' Form2 here is the default instance, so reading it creates the window if Inactivity
@@ -232,11 +232,11 @@ Public Class Form1
     End Sub
 
     Private Sub CheckToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckToolStripMenuItem.Click
-        ' When dum is 1, it is reset to 0 and webber is closed first. Closing disposes the default
-        ' instance, so the Show after it opens a new window. Otherwise the existing window is
+        ' When loaded is 1, it is reset to 0 and webber is closed first. Closing disposes the
+        ' default instance, so the Show after it opens a new window. Otherwise the existing window is
         ' shown.
-        If webber.dum = 1 Then
-            webber.dum = 0
+        If webber.loaded = 1 Then
+            webber.loaded = 0
             webber.Close()
             webber.Show()
         Else
@@ -254,25 +254,25 @@ Public Class Form1
         Gizmo.Show()
     End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        ' One tick fills at most one slot. Unless gizzy is set to another number first, the next
-        ' copy overwrites the same slot.
-        If gizzy = 1 Then
+        ' One tick fills at most one slot. Unless gizmoSlot is set to another number first, the
+        ' next copy overwrites the same slot.
+        If gizmoSlot = 1 Then
             giz1 = Gizmo.TextBox1.Text
             Timer1.Stop()
 
-        ElseIf gizzy = 2 Then
+        ElseIf gizmoSlot = 2 Then
             giz2 = Gizmo.TextBox1.Text
             Timer1.Stop()
 
-        ElseIf gizzy = 3 Then
+        ElseIf gizmoSlot = 3 Then
             giz3 = Gizmo.TextBox1.Text
             Timer1.Stop()
 
         End If
 
 
-        ' Stops the timer even when gizzy matches no slot, so every start yields exactly one tick.
-        ' With an Interval of 1 the copy follows almost at once.
+        ' Stops the timer even when gizmoSlot matches no slot, so every start yields exactly one
+        ' tick. With an Interval of 1 the copy follows almost at once.
         Timer1.Stop()
     End Sub
 
@@ -299,7 +299,7 @@ Public Class Form1
         If TextBox3.Text <> "" Then
             rcon = TextBox3.Text
         End If
-        If TextBox9.Text <> delta.Text Then
+        If TextBox9.Text <> emptyScoreboard.Text Then
             scoreboard = TextBox9.Text
         End If
         If Form2.TextBox1.Text <> "" Then
@@ -412,7 +412,7 @@ Public Class Form1
         If TextBox3.Text <> "" Then
             rcon = TextBox3.Text
         End If
-        If TextBox9.Text <> delta.Text Then
+        If TextBox9.Text <> emptyScoreboard.Text Then
             scoreboard = TextBox9.Text
         End If
         If Form2.TextBox1.Text <> "" Then
@@ -517,8 +517,8 @@ Public Class Form1
         CheckBox2.Checked = False
         CheckBox3.Checked = False
         CheckBox4.Checked = False
-        ' With gizzy at 0, a later Timer1 tick copies nothing.
-        gizzy = 0
+        ' With gizmoSlot at 0, a later Timer1 tick copies nothing.
+        gizmoSlot = 0
         giz1 = ""
         giz2 = ""
         giz3 = ""
@@ -556,7 +556,7 @@ Public Class Form1
         If TextBox3.Text <> "" Then
             rcon = TextBox3.Text
         End If
-        If TextBox9.Text <> delta.Text Then
+        If TextBox9.Text <> emptyScoreboard.Text Then
             scoreboard = TextBox9.Text
         End If
         If Form2.TextBox1.Text <> "" Then
@@ -658,7 +658,7 @@ Public Class Form1
         CheckBox2.Checked = False
         CheckBox3.Checked = False
         CheckBox4.Checked = False
-        gizzy = 0
+        gizmoSlot = 0
         giz1 = ""
         giz2 = ""
         giz3 = ""
@@ -676,7 +676,7 @@ Public Class Form1
         CheckBox2.Checked = False
         CheckBox3.Checked = False
         CheckBox4.Checked = False
-        gizzy = 0
+        gizmoSlot = 0
         giz1 = ""
         giz2 = ""
         giz3 = ""
@@ -698,8 +698,8 @@ Public Class Form1
 
     Private Sub CheckToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckToolStripMenuItem1.Click
         ' Same logic as CheckToolStripMenuItem_Click, from the tray menu.
-        If webber.dum = 1 Then
-            webber.dum = 0
+        If webber.loaded = 1 Then
+            webber.loaded = 0
             webber.Close()
             webber.Show()
         Else

@@ -2,9 +2,9 @@ Public Class webber
     ''' <summary>
     ''' 1 once the window has loaded, so Form1's Updates > Check closes it and opens a fresh one.
     ''' </summary>
-    Public dum As Integer
+    Public loaded As Integer
 
     Private Sub webber_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        dum = 1
+        loaded = 1
     End Sub
 End Class

@@ -80,7 +80,7 @@ Public Class WindowsTests
                    Assert.True(first.IsDisposed)
                    Assert.NotSame(first, Forms.webber)
                    Assert.True(Forms.webber.Visible)
-                   Assert.Equal(1, Forms.webber.dum)
+                   Assert.Equal(1, Forms.webber.loaded)
                End Sub)
     End Sub
 End Class
