@@ -119,14 +119,12 @@ Public Class Form1
 
         ' Cancelling the dialog writes nothing, and the values gathered above are dropped.
         If save.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            Dim saved = save.FileName
             ' Late binding to the COM FileSystemObject: every call on fileSystem and objwrite is
             ' resolved at run time, so a misspelled method fails only when a save runs.
             Dim fileSystem As Object = CreateObject("Scripting.FileSystemObject")
             ' FileSystemObject mode 2 opens for writing and replaces any existing content, and
-            ' True creates the file if it does not exist. Appending "" makes the file name a
-            ' string for the late-bound call.
-            Dim objwrite = fileSystem.OpenTextFile(saved & "", 2, True)
+            ' True creates the file if it does not exist.
+            Dim objwrite = fileSystem.OpenTextFile(save.FileName, 2, True)
 
 
             objwrite.WriteLine("//This config was created with MoHConfig. Thankyou for using MoHConfig")
@@ -227,7 +225,7 @@ Public Class Form1
 
     Private Sub CheckVersionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckVersionToolStripMenuItem.Click
         ' The number shown is the running assembly's version.
-        MsgBox("MohConfig:" & vbCr & vbCr & "Version: " & My.Application.Info.Version.ToString, 0, "MoHConfig Version")
+        MsgBox("MohConfig:" & vbCr & vbCr & "Version: " & My.Application.Info.Version.ToString, MsgBoxStyle.OkOnly, "MoHConfig Version")
 
     End Sub
 
@@ -322,9 +320,8 @@ Public Class Form1
         save.Filter = "Configuration File|*.cfg"
 
         If save.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            Dim saved = save.FileName
             Dim fileSystem As Object = CreateObject("Scripting.FileSystemObject")
-            Dim objwrite = fileSystem.OpenTextFile(saved & "", 2, True)
+            Dim objwrite = fileSystem.OpenTextFile(save.FileName, 2, True)
 
 
             objwrite.WriteLine("//This config was created with MoHConfig. Thankyou for using MoHConfig")
@@ -437,9 +434,8 @@ Public Class Form1
         save.Filter = "Special Save - Text File|*.txt"
 
         If save.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            Dim saved = save.FileName
             Dim fileSystem As Object = CreateObject("Scripting.FileSystemObject")
-            Dim objwrite = fileSystem.OpenTextFile(saved & "", 2, True)
+            Dim objwrite = fileSystem.OpenTextFile(save.FileName, 2, True)
 
 
             objwrite.WriteLine("//This config was created with MoHConfig. Thankyou for using MoHConfig")
@@ -581,9 +577,8 @@ Public Class Form1
         save.Filter = "Special Save - Text File|*.txt"
 
         If save.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            Dim saved = save.FileName
             Dim fileSystem As Object = CreateObject("Scripting.FileSystemObject")
-            Dim objwrite = fileSystem.OpenTextFile(saved & "", 2, True)
+            Dim objwrite = fileSystem.OpenTextFile(save.FileName, 2, True)
 
 
             objwrite.WriteLine("//This config was created with MoHConfig. Thankyou for using MoHConfig")
